@@ -1,0 +1,11 @@
+''' <summary>
+''' Info about us: the program's name, version and sites. Shown modal from Info.
+''' </summary>
+Public Class Dialog4
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+End Class
