@@ -7,10 +7,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
-        WaitFor(Function() Application.OpenForms.Count = 0, 2)
+        CloseAll()
     End Sub
 
     <Fact>
