@@ -234,6 +234,7 @@ Public Class frmMain
     ''' it runs for 0, 1 and 2.
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ToolStripMenuItem8.Checked = loadFavoritesOnLoad
         If loadFavoritesOnLoad Then
             Dim favoritesMenuSize As Integer = My.Settings.Favorites_Menu.Count
             For ndx As Integer = 0 To favoritesMenuSize - 1
@@ -612,17 +613,17 @@ Public Class frmMain
     End Sub
 
     Private Sub tsMnuMediumText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsMnuMediumText.Click
-        webBrowse.Document.ExecCommand("FontSize", False, 1)
+        webBrowse.Document.ExecCommand("FontSize", False, 3)
 
     End Sub
 
     Private Sub tsMnuLargeText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsMnuLargeText.Click
-        webBrowse.Document.ExecCommand("FontSize", False, 1)
+        webBrowse.Document.ExecCommand("FontSize", False, 5)
 
     End Sub
 
     Private Sub tsMnuLargestText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsMnuLargestText.Click
-        webBrowse.Document.ExecCommand("FontSize", False, 1)
+        webBrowse.Document.ExecCommand("FontSize", False, 7)
 
     End Sub
 
@@ -724,7 +725,7 @@ Public Class frmMain
     End Sub
 
     Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
-
+        My.Settings.Favorites_AutoLoad = ToolStripMenuItem8.Checked
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -777,7 +778,10 @@ Public Class frmMain
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
-
+        ToolStripComboBox1.Items.Clear()
+        For Each favorite As String In My.Settings.Favorites_Menu
+            ToolStripComboBox1.Items.Add(favorite)
+        Next
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click

@@ -83,4 +83,28 @@ Public Class MainWindowTests
         Assert.Equal({"http://b.example/"}, Settings().Favorites_Menu.Cast(Of String)())
     End Sub
 
+    <Fact>
+    Public Sub ManualLoadListsTheSavedFavoritesOnce()
+        Settings().Favorites_Menu.AddRange({"http://a.example/", "http://b.example/"})
+        Settings().Favorites_AutoLoad = False
+        Dim main As frmMain = ShowMain()
+        Assert.Empty(main.ToolStripComboBox1.Items)
+        main.ToolStripMenuItem7.PerformClick()
+        main.ToolStripMenuItem7.PerformClick()
+        Assert.Equal({"http://a.example/", "http://b.example/"}, main.ToolStripComboBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub LoadAtStartupOffLeavesTheNextWindowEmpty()
+        Settings().Favorites_Menu.Add("http://a.example/")
+        Dim main As frmMain = ShowMain()
+        Assert.True(main.ToolStripMenuItem8.Checked)
+        main.ToolStripMenuItem8.PerformClick()
+        Assert.False(Settings().Favorites_AutoLoad)
+
+        Dim nextWindow As frmMain = ShowMain()
+        Assert.Empty(nextWindow.ToolStripComboBox1.Items)
+        Assert.False(nextWindow.ToolStripMenuItem8.Checked)
+    End Sub
+
 End Class
