@@ -117,8 +117,9 @@ Public Class frmMain
         End If
 
         ' During Navigating, webBrowse.Url still holds the page being left, and the address being
-        ' requested is in e.Url. The address box gets the new address in web_Navigated.
-        txtURL.Text = webBrowse.Url.AbsoluteUri
+        ' requested is in e.Url. The address box gets the new address in web_Navigated. Before the
+        ' first page has loaded there is no page being left, and Url is Nothing.
+        If webBrowse.Url IsNot Nothing Then txtURL.Text = webBrowse.Url.AbsoluteUri
 
     End Sub
 #End Region
@@ -196,11 +197,13 @@ Public Class frmMain
                     ' so nothing from the previous frame shows through.
                     linearBotola = New LinearGradientBrush(pic.DisplayRectangle, Color.AliceBlue, Color.MidnightBlue, cnt)
                     gppBotola.FillRectangle(linearBotola, pic.DisplayRectangle)
+                    linearBotola.Dispose()
                     ' The pause comes before the bitmap is assigned. Each frame therefore appears
                     ' about 250 ms after it was painted, and the first frame of a run shows only
-                    ' after the first wait.
+                    ' after the first wait. pic belongs to the form's thread, so the bitmap is
+                    ' handed to bgLogo_ProgressChanged, which runs there.
                     timeOut(250)
-                    pic.Image = newImage
+                    bgLogo.ReportProgress(cnt, newImage)
                 Next
                 If bgLogo.CancellationPending Then
                     bgLogo.CancelAsync()
@@ -213,6 +216,7 @@ Public Class frmMain
             ' used as the box caption.
             MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK)
         End Try
+        gppBotola.Dispose()
 
     End Sub
 #End Region
@@ -350,9 +354,11 @@ Public Class frmMain
         If tsMnuPasteClipboard.Checked Then
             webBrowse.Document.ExecCommand("paste", False, Nothing)
         Else
-            ' InputBox returns an empty string when the user cancels, and that string is still
-            ' passed on to the paste command.
+            ' The paste command takes no value and always pastes the clipboard, so the text is put
+            ' on the clipboard first. InputBox returns an empty string when the user cancels, and
+            ' that string is still what gets pasted.
             Dim val As String = InputBox("Which text do you want to use for pasting?", "  Specifiy Paste Value", "..")
+            Clipboard.SetDataObject(val)
             webBrowse.Document.ExecCommand("paste", False, val)
 
         End If
@@ -580,6 +586,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub bgLogo_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgLogo.DoWork
         drawActiveLogo()
+    End Sub
+
+    ''' <summary>
+    ''' Shows a frame of the animation on the form's thread, and releases the previous run's bitmap
+    ''' once pic no longer shows it.
+    ''' </summary>
+    Private Sub bgLogo_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles bgLogo.ProgressChanged
+        Dim oldImage As Image = pic.Image
+        pic.Image = CType(e.UserState, Image)
+        If oldImage IsNot Nothing AndAlso oldImage IsNot pic.Image Then oldImage.Dispose()
     End Sub
 
     Private Sub bgLogo_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgLogo.RunWorkerCompleted
