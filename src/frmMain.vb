@@ -359,7 +359,7 @@ Public Class frmMain
             ' that string is still what gets pasted.
             Dim val As String = InputBox("Which text do you want to use for pasting?", "  Specifiy Paste Value", "..")
             Clipboard.SetDataObject(val)
-            webBrowse.Document.ExecCommand("paste", False, val)
+            webBrowse.Document.ExecCommand("paste", False, Nothing)
 
         End If
     End Sub
