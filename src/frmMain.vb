@@ -240,8 +240,7 @@ Public Class frmMain
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ToolStripMenuItem8.Checked = loadFavoritesOnLoad
         If loadFavoritesOnLoad Then
-            Dim favoritesMenuSize As Integer = My.Settings.Favorites_Menu.Count
-            For ndx As Integer = 0 To favoritesMenuSize - 1
+            For ndx As Integer = 0 To My.Settings.Favorites_Menu.Count - 1
                 ToolStripComboBox1.Items.Add(My.Settings.Favorites_Menu.Item(ndx))
             Next
         End If
